@@ -1,0 +1,4 @@
+Partial Class FrmHangman
+    Inherits System.Windows.Forms.Form
+
+End Class
