@@ -18,7 +18,7 @@ Partial Public Class FrmHangman
     Public cNewGame As New ClassNewGame
     Public cAchievements As New ClassAchievements
     Public cOptions As New ClassOptions
-    Dim loaded_words_list As New List(Of String)
+    Friend loaded_words_list As New List(Of String)
 
     Public Sub New()
         InitializeComponent()
@@ -402,19 +402,72 @@ Partial Public Class FrmHangman
         End If
     End Sub
 
+    ''' <summary>
+    ''' Draws a random entry of loaded_words_list and sets up its cells, the keyboard and the
+    ''' buttons. An empty entry leaves lbl1 empty, and the caller draws again. Hints open letters
+    ''' by DifficultLevel: 5 none, 4 one, 3 two, 2 one to three, 1 two to three.
+    ''' </summary>
+    Sub SelectRandomWord()
+        Dim arrLabelsToForeach() As Label = {lbl1, lbl2, lbl3, lbl4, lbl5, lbl6, lbl7, lbl8, lbl9, lbl10, lbl11}
+        Dim arrKeys() As Button = {cmd1, cmd2, cmd3, cmd4, cmd5, cmd6, cmd7, cmd8, cmd9, cmd10, cmd11, cmd12, cmd13, cmd14, cmd15, cmd16, cmd17,
+            cmd18, cmd19, cmd20, cmd21, cmd22, cmd23, cmd24, cmd25, cmd26, cmd27, cmd28, cmd29, cmd30, cmd31, cmd32, cmd33}
+        WordGame1 = ""
+        If loaded_words_list.Count > 0 Then WordGame1 = loaded_words_list(RandomWord.Next(loaded_words_list.Count)).Trim()
+        Dim chars(10) As Char
+        For i As Integer = 0 To 10
+            If i < WordGame1.Length Then chars(i) = WordGame1(i)
+            arrLabelsToForeach(i).Text = If(i < WordGame1.Length, "_", "")
+            arrLabelsToForeach(i).BackColor = Color.Snow
+        Next
+        WordLetter1 = chars(0) : WordLetter2 = chars(1) : WordLetter3 = chars(2) : WordLetter4 = chars(3) : WordLetter5 = chars(4) : WordLetter6 = chars(5)
+        WordLetter7 = chars(6) : WordLetter8 = chars(7) : WordLetter9 = chars(8) : WordLetter10 = chars(9) : WordLetter11 = chars(10)
+        For Each key As Button In arrKeys
+            key.Enabled = True : key.BackColor = Color.LavenderBlush
+        Next
+        ' Подсказки: открываем случайные буквы слова во всех их клетках
+        Dim HintsCount As Integer
+        Select Case DifficultLevel
+            Case 4 : HintsCount = 1
+            Case 3 : HintsCount = 2
+            Case 2 : HintsCount = RandomWord.Next(1, 4)
+            Case 1 : HintsCount = RandomWord.Next(2, 4)
+        End Select
+        Dim Letters As List(Of Char) = WordGame1.Distinct().ToList()
+        HintsCount = Math.Min(HintsCount, Letters.Count - 1)
+        For h As Integer = 1 To HintsCount
+            Dim Hint As Char = Letters(RandomWord.Next(Letters.Count))
+            Letters.Remove(Hint)
+            For i As Integer = 0 To WordGame1.Length - 1
+                If WordGame1(i) = Hint Then arrLabelsToForeach(i).Text = Hint
+            Next
+            For Each key As Button In arrKeys
+                If key.Text = Hint Then key.Enabled = False
+            Next
+        Next
+        pLetters.Enabled = True
+        pbHangman.BackgroundImage = My.Resources.h3p
+        btnContinue.Enabled = False : btnContinue.Style = ButtonChrome.StyleButton.Gray
+        btnSkip.Enabled = True : btnSkip.Style = ButtonChrome.StyleButton.Blue
+        btnAllWord.Enabled = True : btnAllWord.Style = ButtonChrome.StyleButton.Blue
+        AllLettersMessage = ""
+        TimeOf = CDate("00:00") : lblTimeOf.Text = "00:00"
+        TimerTimeOF.Enabled = True
+    End Sub
+
+    Dim RandomWord As New Random
     ' Зазор между строками лейблов на основном экране
     Dim YLoc As Integer = 77
     ' Поля с текстом со вкладки "Слова в наборе"
-    Dim CategoryBox0 As New TextBox
-    Dim CategoryBox1 As New TextBox
-    Dim CategoryBox2 As New TextBox
-    Dim CategoryBox3 As New TextBox
-    Dim CategoryBox4 As New TextBox
-    Dim CategoryBox5 As New TextBox
-    Dim CategoryBox6 As New TextBox
-    Dim CategoryBox7 As New TextBox
-    Dim CategoryBox8 As New TextBox
-    Dim CategoryBox9 As New TextBox
-    Dim CategoryBox10 As New TextBox
-    Dim CategoryBox11 As New TextBox
+    Friend CategoryBox0 As New TextBox
+    Friend CategoryBox1 As New TextBox
+    Friend CategoryBox2 As New TextBox
+    Friend CategoryBox3 As New TextBox
+    Friend CategoryBox4 As New TextBox
+    Friend CategoryBox5 As New TextBox
+    Friend CategoryBox6 As New TextBox
+    Friend CategoryBox7 As New TextBox
+    Friend CategoryBox8 As New TextBox
+    Friend CategoryBox9 As New TextBox
+    Friend CategoryBox10 As New TextBox
+    Friend CategoryBox11 As New TextBox
 End Class
