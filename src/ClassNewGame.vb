@@ -330,7 +330,7 @@ Public Class ClassNewGame
             .ErrorsCount = 0 : .ErrorsCount2 = 0 : .ErrorsCountFull = 0 : .ErrorsCountFull2 = 0 : .StepsNum = 0
             .PointsCount = 0 : .PointsCount2 = 0 : .WinsCount = 0 : .WinsCount2 = 0 : .LooseCount = 0 : .LooseCount2 = 0
             .SkippedCount1 = 0 : .SkippedCount2 = 0 : .AllWordCount1 = 0 : .AllWordCount2 = 0
-            .lblPoints1.Text = "0" : .lblPoints2.Text = "0" : .lblErrors1.Text = "0" : .lblErrors2.Text = "0" : .lblWins1.Text = "0" : .lblWins2.Text = "0" : .lblLoose1.Text = "0" : .lblLoose1.Text = "0"
+            .lblPoints1.Text = "0" : .lblPoints2.Text = "0" : .lblErrors1.Text = "0" : .lblErrors2.Text = "0" : .lblWins1.Text = "0" : .lblWins2.Text = "0" : .lblLoose1.Text = "0" : .lblLoose2.Text = "0"
             ' The round counter starts at 1, overriding the 0 assigned a few lines above.
             .StepsNum = 1 : .lblRoundOf.Text = "1 из " & .CountGameRounds.ToString : .btnContinue.Text = "Продолжить"
             ' CDate("00:00") gives a Date whose time part is zero, so all three game timers start

@@ -148,7 +148,7 @@ Public Class ClassOptions
                     .CountGameRounds = 20
                     .cNewGame.SelectedButtonId_NewGame = 8
                 Case 2
-                    .CountGameRounds = 30
+                    .CountGameRounds = 50
                     .cNewGame.SelectedButtonId_NewGame = 9
                 Case 3
                     ' Only the custom limit reads the round count from numCountGameRounds.

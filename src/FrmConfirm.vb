@@ -7,6 +7,15 @@ Public Class frmConfirm
     Public cSounds As New ClassSounds
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        ConfirmAction()
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The work of each case, done on OK, or at once by the toolbar when there is nothing to confirm.
+    ''' </summary>
+    Public Sub ConfirmAction()
         Select Case FrmHangman.ConfirmNum
             Case 0
                 'Очистка журнала
@@ -61,9 +70,6 @@ Public Class frmConfirm
                 FrmHangman.BgwUpdateAchievements.RunWorkerAsync()
 
         End Select
-
-        Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.Close()
     End Sub
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click

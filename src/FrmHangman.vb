@@ -454,6 +454,198 @@ Partial Public Class FrmHangman
         TimerTimeOF.Enabled = True
     End Sub
 
+    ' === Экран новой игры
+    Private Sub NewGameParameters_Click(sender As Object, e As EventArgs) Handles btn1Player.Click, btn2Players.Click,
+                btnDifficultVeryHigh.Click, btnDifficultHigh.Click, btnDifficultNormal.Click, btnDifficultLow.Click, btnDifficultVeryLow.Click,
+                btnLimit1.Click, btnLimit2.Click, btnLimit3.Click, btnLimit4.Click, numCountGameRounds.Click
+        ' Ids as SelectNewGameParameters reads them: 0–1 mode, 2–6 difficulty, 7–10 word count
+        Dim arrButtons() As Control = {btn1Player, btn2Players, btnDifficultVeryHigh, btnDifficultHigh, btnDifficultNormal, btnDifficultLow,
+            btnDifficultVeryLow, btnLimit1, btnLimit2, btnLimit3, btnLimit4}
+        cNewGame.SelectedButtonId_NewGame = If(sender Is numCountGameRounds, 10, Array.IndexOf(arrButtons, sender))
+        If sender Is btn1Player Then iTypeMode = 0
+        If sender Is btn2Players Then iTypeMode = 1
+        If cNewGame.SelectedButtonId_NewGame = 10 Then CountGameRounds = numCountGameRounds.Value
+        cNewGame.SelectNewGameParameters()
+        cSounds.SoundSelector = 2
+        cSounds.SoundEffects()
+    End Sub
+    Private Sub BtnLimit4_MouseHover(sender As Object, e As EventArgs) Handles btnLimit4.MouseHover
+        numCountGameRounds.BackColor = btnLimit4.FlatAppearance.MouseOverBackColor
+    End Sub
+    Private Sub BtnLimit4_MouseLeave(sender As Object, e As EventArgs) Handles btnLimit4.MouseLeave
+        numCountGameRounds.BackColor = btnLimit4.BackColor
+    End Sub
+    Private Sub TimerStrName_Tick(sender As Object, e As EventArgs) Handles TimerStrName.Tick
+        L10n_Interface()
+        btnLimit4.Text = NumCountGameRoundsL10n & " "
+    End Sub
+    Private Sub LbWords_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbWords.SelectedIndexChanged
+        cNewGame.SelectCategory()
+    End Sub
+    Private Sub TxtGamer_TextChanged(sender As Object, e As EventArgs) Handles txtGamer1.TextChanged, txtGamer2.TextChanged
+        cNewGame.CheckGamersName()
+    End Sub
+    Private Sub BtnStartGame_Click(sender As Object, e As EventArgs) Handles btnStartGame.Click
+        cNewGame.StartNewGame()
+        cSounds.SoundSelector = 1
+        cSounds.SoundEffects()
+    End Sub
+
+    ' === Ход игры
+    Private Sub BtnSkip_Click(sender As Object, e As EventArgs) Handles btnSkip.Click
+        ' Пропуск слова: номер раунда не меняется, AddStat считает пропуски как лишние слова
+        If WhoGamer = 1 Then
+            SkippedCount1 += 1
+            ErrorsCount = 0
+        Else
+            SkippedCount2 += 1
+            ErrorsCount2 = 0
+        End If
+        cSounds.SoundSelector = 7
+        cSounds.SoundEffects()
+        SelectRandomWord()
+        If lbl1.Text = "" Then SelectRandomWord()
+    End Sub
+    Private Sub BtnContinue_Click(sender As Object, e As EventArgs) Handles btnContinue.Click
+        If btnContinue.Text = "Новая игра" Then
+            StopAnimWin()
+            tcJHangman.SelectedIndex = 0
+            tsbNew.Visible = False
+            Exit Sub
+        End If
+        If WhoGamer = 1 Then TimeFull1 = TimeFull1.Add(TimeOf.TimeOfDay) Else TimeFull2 = TimeFull2.Add(TimeOf.TimeOfDay)
+        TimeFull = TimeFull.Add(TimeOf.TimeOfDay)
+        If StepsNum >= CountGameRounds Then
+            EndGame()
+            Exit Sub
+        End If
+        StepsNum += 1
+        lblRoundOf.Text = StepsNum.ToString & " из " & CountGameRounds.ToString
+        If iTypeMode = 1 Then
+            WhoGamer = If(WhoGamer = 1, 2, 1)
+            lblGamer1.ForeColor = If(WhoGamer = 1, Color.SteelBlue, Color.Black)
+            lblGamer2.ForeColor = If(WhoGamer = 2, Color.SteelBlue, Color.Black)
+        End If
+        ErrorsCount = 0 : ErrorsCount2 = 0
+        SelectRandomWord()
+        If lbl1.Text = "" Then SelectRandomWord()
+    End Sub
+    ''' <summary>
+    ''' Ends the game after its last round: the results with stars, the log row, level-up and the
+    ''' win animation.
+    ''' </summary>
+    Sub EndGame()
+        pLetters.Enabled = False
+        btnSkip.Enabled = False : btnSkip.Style = ButtonChrome.StyleButton.Gray
+        btnAllWord.Enabled = False : btnAllWord.Style = ButtonChrome.StyleButton.Gray
+        lblResPoint1.Text = PointsCount.ToString : lblResPoint2.Text = PointsCount2.ToString
+        lblGamer2Res.Visible = iTypeMode = 1 : lblResPoint2.Visible = iTypeMode = 1 : pb2AvatarRes.Visible = iTypeMode = 1
+        Dim arrStars1() As PictureBox = {pb1Star1, pb1Star2, pb1Star3, pb1Star4, pb1Star5}
+        Dim arrStars2() As PictureBox = {pb2Star1, pb2Star2, pb2Star3, pb2Star4, pb2Star5}
+        For i As Integer = 0 To 4
+            arrStars1(i).Visible = StarEarned(PointsCount, TimeFull1, i)
+            arrStars2(i).Visible = iTypeMode = 1 AndAlso StarEarned(PointsCount2, TimeFull2, i)
+        Next
+        pResult.Visible = True
+        Dim Names() As String = If(iTypeMode = 1, {GamerName1, GamerName2}, {GamerName1})
+        Dim LevelsBefore() As Integer = Names.Select(Function(n) GamerLevel(n)).ToArray()
+        cStat.AddStat()
+        tsbStat.Visible = True : tsbAchievements.Visible = True : tsSep1.Visible = True
+        btnContinue.Text = "Новая игра"
+        If cOptions.bAnimation Then
+            AnimStep = 0
+            TimerAnimWin.Enabled = True
+        End If
+        For p As Integer = 0 To Names.Length - 1
+            CheckLevelUp = LevelsBefore(p)
+            If GamerLevel(Names(p)) > CheckLevelUp Then
+                frmLevelUp.lblLevelUp3.Text = cAchievements.CurrentLevel.ToString
+                frmLevelUp.lblLevelUp5.Text = lblAchievementsCurrentStatus.Text
+                frmLevelUp.ShowDialog()
+            End If
+        Next
+    End Sub
+    ''' <summary>
+    ''' Star i (0–4) by FrmMoreStat's rule: points per second above i + 6 − DifficultLevel.
+    ''' </summary>
+    Function StarEarned(Points As Integer, Time As Date, i As Integer) As Boolean
+        Return Points / (Time.Minute * 60 + Time.Second) > i + 6 - DifficultLevel
+    End Function
+    ''' <summary>
+    ''' A player's level from the log, as ClassAchievements counts it for the chosen player; 1 for a
+    ''' player who is not in the log yet.
+    ''' </summary>
+    Function GamerLevel(Name As String) As Integer
+        If Not lvStat.Items.Cast(Of ListViewItem).Any(Function(r) r.SubItems(5).Text = Name Or r.SubItems(7).Text = Name) Then Return 1
+        If Not lbGamersList.Items.Contains(Name) Then lbGamersList.Items.Add(Name)
+        lbGamersList.SelectedItem = Name
+        cAchievements.CheckAchievements()
+        Return cAchievements.CurrentLevel
+    End Function
+    Private Sub TimerAnimWin_Tick(sender As Object, e As EventArgs) Handles TimerAnimWin.Tick
+        AnimStep += 1
+        If AnimStep > 100 Then
+            StopAnimWin()
+        Else
+            pbHangman.Location = New Point(0, YLoc + If(AnimStep Mod 2 = 0, 1, -1) * (AnimStep Mod 10))
+        End If
+    End Sub
+    Private Sub PbHangman_Click(sender As Object, e As EventArgs) Handles pbHangman.Click
+        StopAnimWin()
+    End Sub
+    Sub StopAnimWin()
+        TimerAnimWin.Enabled = False
+        AnimStep = 0
+        pbHangman.Location = New Point(0, YLoc)
+    End Sub
+
+    ' === Панель инструментов и меню "Справка"
+    Private Sub ToolbarConfirm_Click(sender As Object, e As EventArgs) Handles tsbNew.Click, tsbStat.Click, tsbAchievements.Click
+        ' 1 новая игра, 2 журнал, 3 достижения: во время незавершённой игры сначала спрашиваем
+        ConfirmNum = If(sender Is tsbNew, 1, If(sender Is tsbStat, 2, 3))
+        If tcJHangman.SelectedIndex = 1 AndAlso btnContinue.Text <> "Новая игра" Then
+            frmConfirm.ShowDialog()
+        Else
+            frmConfirm.ConfirmAction()
+        End If
+    End Sub
+    Private Sub LbGamersList_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbGamersList.SelectedIndexChanged
+        If lbGamersList.SelectedItem IsNot Nothing Then cAchievements.CheckAchievements()
+    End Sub
+    Private Sub BtnClearStat_Click(sender As Object, e As EventArgs) Handles btnClearStat.Click
+        ConfirmNum = 0
+        frmConfirm.ShowDialog()
+    End Sub
+    Private Sub TsbSounds_Click(sender As Object, e As EventArgs) Handles tsbSounds.Click
+        cOptions.bSounds = tsbSounds.Checked
+    End Sub
+    Private Sub TsbOptions_Click(sender As Object, e As EventArgs) Handles tsbOptions.Click
+        FrmOptions.ShowDialog()
+    End Sub
+    Private Sub TsbAbout_Click(sender As Object, e As EventArgs) Handles tsbAbout.Click
+        AboutBox1.ShowDialog()
+    End Sub
+    Private Sub TsbCheckUpdate_Click(sender As Object, e As EventArgs) Handles tsbCheckUpdate.Click
+        frmCheckUpdate.ShowDialog()
+    End Sub
+    Private Sub Help_Click(sender As Object, e As EventArgs) Handles tsbHelp.Click, btnRules.Click
+        ' 0 - локальная копия руководства, 1 - веб-версия на сайте автора
+        If cOptions.bHelpDocSource = 0 Then
+            Process.Start(sPathHelpOffline)
+        Else
+            Process.Start("https://author-site.example/jollyhangman/help.html")
+        End If
+    End Sub
+    Private Sub TsbDonate_Click(sender As Object, e As EventArgs) Handles tsbDonate.Click
+        Process.Start("https://author-site.example/jollyhangman/donate.html")
+    End Sub
+    Private Sub TsbBugreport_Click(sender As Object, e As EventArgs) Handles tsbBugreport.Click
+        Process.Start("https://author-site.example/jollyhangman/bugreport.html")
+    End Sub
+    Private Sub TsbFeedback_Click(sender As Object, e As EventArgs) Handles tsbFeedback.Click
+        Process.Start("https://author-site.example/jollyhangman/feedback.html")
+    End Sub
+
     Dim RandomWord As New Random
     ' Зазор между строками лейблов на основном экране
     Dim YLoc As Integer = 77
