@@ -42,4 +42,36 @@ Module Program
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Runs act on the first form of type T that opens, such as a modal dialog, from a timer of the dialog's loop.</summary>
+    Public Sub WhenOpen(Of T As Form)(act As Action(Of T))
+        Dim poll As New Timer With {.Interval = 50}
+        AddHandler poll.Tick, Sub()
+                                  Dim open = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(d) d.Visible)
+                                  If open Is Nothing Then Exit Sub
+                                  poll.Dispose()
+                                  act(open)
+                              End Sub
+        poll.Start()
+    End Sub
+
+    ''' <summary>Types the names and presses "Играть".</summary>
+    Public Sub StartGame(f As FrmHangman, name1 As String, Optional name2 As String = "")
+        f.txtGamer2.Text = name2
+        f.txtGamer1.Text = name1
+        f.btnStartGame.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses the letter keys of the current word that are still open, then Continue.</summary>
+    Public Sub GuessWord(f As FrmHangman, Optional pressContinue As Boolean = True)
+        For Each letter In f.WordGame1.Distinct()
+            Dim key = f.pLetters.Controls.OfType(Of Button)().First(Function(b) b.Text = letter)
+            ' The clock's tick turns the keyboard back on after each key, once a second.
+            f.pLetters.Enabled = True
+            If key.Enabled Then key.PerformClick()
+        Next
+        Application.DoEvents()
+        If pressContinue Then f.btnContinue.PerformClick()
+    End Sub
+
 End Module
