@@ -1,14 +1,14 @@
 Public NotInheritable Class AboutBox1
     Private Sub LlblEmail_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblEmail.LinkClicked
-        Process.Start("mailto:author@author-site.example")
+        OpenWithDesktop("mailto:author@author-site.example")
     End Sub
 
     Private Sub LlblOfficial_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblOfficial.LinkClicked
-        Process.Start("https://author-site.example/jollyhangman/review.html")
+        OpenWithDesktop("https://author-site.example/jollyhangman/review.html")
     End Sub
 
     Private Sub RtbLicense_LinkClicked(sender As Object, e As LinkClickedEventArgs) Handles rtbLicense.LinkClicked
-        Process.Start(e.LinkText)
+        OpenWithDesktop(e.LinkText)
     End Sub
 
     Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

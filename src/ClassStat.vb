@@ -39,7 +39,7 @@ Public Class ClassStat
             For i = 0 To iBuffer
                 sBuffer = sBuffer & .lbWords.SelectedItems.Item(i).ToString() & ", "
             Next
-            sBuffer = sBuffer.TrimEnd(", ")
+            sBuffer = sBuffer.TrimEnd(","c, " "c)
             lvi.SubItems.Add(sBuffer)
 
             ' Each branch adds exactly one column. A DifficultLevel outside 1–5 adds none and

@@ -631,19 +631,19 @@ Partial Public Class FrmHangman
     Private Sub Help_Click(sender As Object, e As EventArgs) Handles tsbHelp.Click, btnRules.Click
         ' 0 - локальная копия руководства, 1 - веб-версия на сайте автора
         If cOptions.bHelpDocSource = 0 Then
-            Process.Start(sPathHelpOffline)
+            OpenWithDesktop(sPathHelpOffline)
         Else
-            Process.Start("https://author-site.example/jollyhangman/help.html")
+            OpenWithDesktop("https://author-site.example/jollyhangman/help.html")
         End If
     End Sub
     Private Sub TsbDonate_Click(sender As Object, e As EventArgs) Handles tsbDonate.Click
-        Process.Start("https://author-site.example/jollyhangman/donate.html")
+        OpenWithDesktop("https://author-site.example/jollyhangman/donate.html")
     End Sub
     Private Sub TsbBugreport_Click(sender As Object, e As EventArgs) Handles tsbBugreport.Click
-        Process.Start("https://author-site.example/jollyhangman/bugreport.html")
+        OpenWithDesktop("https://author-site.example/jollyhangman/bugreport.html")
     End Sub
     Private Sub TsbFeedback_Click(sender As Object, e As EventArgs) Handles tsbFeedback.Click
-        Process.Start("https://author-site.example/jollyhangman/feedback.html")
+        OpenWithDesktop("https://author-site.example/jollyhangman/feedback.html")
     End Sub
 
     Dim RandomWord As New Random

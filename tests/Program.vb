@@ -18,11 +18,14 @@ Module Program
         End Get
     End Property
 
-    ''' <summary>Closes the last main form, writes the given log and options (Nothing: none), and shows a new one.</summary>
-    Public Function Start(Optional statLines As String() = Nothing, Optional optionLines As String() = Nothing) As FrmHangman
+    ''' <summary>
+    ''' Closes the last main form and shows a new one: on an empty folder when fresh, else on the
+    ''' given log and options (sounds off by default: Mono slows down with every sound it plays here).
+    ''' </summary>
+    Public Function Start(Optional statLines As String() = Nothing, Optional optionLines As String() = Nothing, Optional fresh As Boolean = False) As FrmHangman
         Global.JollyHangman.My.MyProject.Forms.FrmHangman = Nothing
         If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
-        If statLines IsNot Nothing OrElse optionLines IsNot Nothing Then
+        If Not fresh Then
             Directory.CreateDirectory(DataFolder)
             File.WriteAllLines(Path.Combine(DataFolder, "stat.txt"), If(statLines, {}), Text.Encoding.UTF8)
             File.WriteAllLines(Path.Combine(DataFolder, "options.txt"), If(optionLines, {"False", "", "", "0", "False", "False", "False", "False", "True", "0", "2", "0", "100", "0"}), Text.Encoding.UTF8)

@@ -2,7 +2,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartWritesSettingsAndLogAndOpensTheNewGameScreen()
-        Dim f = Program.Start()
+        Dim f = Program.Start(fresh:=True)
         Assert.Equal(14, File.ReadAllLines(Path.Combine(DataFolder, "options.txt")).Length)
         Assert.True(File.Exists(Path.Combine(DataFolder, "stat.txt")))
         Assert.Contains("ДОРОГА,", f.CategoryBox0.Text)
