@@ -45,12 +45,16 @@ Module Program
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Runs act on the first form of type T that opens, such as a modal dialog, from a timer of the dialog's loop.</summary>
-    Public Sub WhenOpen(Of T As Form)(act As Action(Of T))
+    ''' <summary>
+    ''' Runs act on the first form of type T that opens, such as a modal dialog, from a timer of the
+    ''' dialog's loop: once ready(form) holds, or after 30 seconds.
+    ''' </summary>
+    Public Sub WhenOpen(Of T As Form)(act As Action(Of T), Optional ready As Func(Of T, Boolean) = Nothing)
         Dim poll As New Timer With {.Interval = 50}
+        Dim until As Date = Now.AddSeconds(30)
         AddHandler poll.Tick, Sub()
                                   Dim open = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(d) d.Visible)
-                                  If open Is Nothing Then Exit Sub
+                                  If open Is Nothing OrElse (ready IsNot Nothing AndAlso Not ready(open) AndAlso Now < until) Then Exit Sub
                                   poll.Dispose()
                                   act(open)
                               End Sub
