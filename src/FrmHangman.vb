@@ -578,8 +578,12 @@ Partial Public Class FrmHangman
     Function GamerLevel(Name As String) As Integer
         If Not lvStat.Items.Cast(Of ListViewItem).Any(Function(r) r.SubItems(5).Text = Name Or r.SubItems(7).Text = Name) Then Return 1
         If Not lbGamersList.Items.Contains(Name) Then lbGamersList.Items.Add(Name)
-        lbGamersList.SelectedItem = Name
-        cAchievements.CheckAchievements()
+        If Name.Equals(lbGamersList.SelectedItem) Then
+            cAchievements.CheckAchievements()
+        Else
+            ' The change of selection runs CheckAchievements (LbGamersList_SelectedIndexChanged)
+            lbGamersList.SelectedItem = Name
+        End If
         Return cAchievements.CurrentLevel
     End Function
     Private Sub TimerAnimWin_Tick(sender As Object, e As EventArgs) Handles TimerAnimWin.Tick
