@@ -21,18 +21,24 @@ Module Program
     ''' <summary>
     ''' Closes the last main form and shows a new one: on an empty folder when fresh, else on the
     ''' given log and options (sounds off by default: Mono slows down with every sound it plays here).
+    ''' After an update check earlier in the same process, Mono now and then throws inside the form's
+    ''' Load (a control collection changed under it) and closes the form; it is then started again.
     ''' </summary>
     Public Function Start(Optional statLines As String() = Nothing, Optional optionLines As String() = Nothing, Optional fresh As Boolean = False) As FrmHangman
-        Global.JollyHangman.My.MyProject.Forms.FrmHangman = Nothing
-        If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
-        If Not fresh Then
-            Directory.CreateDirectory(DataFolder)
-            File.WriteAllLines(Path.Combine(DataFolder, "stat.txt"), If(statLines, {}), Text.Encoding.UTF8)
-            File.WriteAllLines(Path.Combine(DataFolder, "options.txt"), If(optionLines, {"False", "", "", "0", "False", "False", "False", "False", "True", "0", "2", "0", "100", "0"}), Text.Encoding.UTF8)
-        End If
-        Form.Show()
-        WaitFor(Function() Form.tcJHangman.SelectedIndex = 0 AndAlso Form.toolsJH.Enabled AndAlso Not Form.BgwLoadStatAndWords.IsBusy)
-        Return Form
+        For attempt = 1 To 3
+            Global.JollyHangman.My.MyProject.Forms.FrmHangman = Nothing
+            If Directory.Exists(DataFolder) Then Directory.Delete(DataFolder, True)
+            If Not fresh Then
+                Directory.CreateDirectory(DataFolder)
+                File.WriteAllLines(Path.Combine(DataFolder, "stat.txt"), If(statLines, {}), Text.Encoding.UTF8)
+                File.WriteAllLines(Path.Combine(DataFolder, "options.txt"), If(optionLines, {"False", "", "", "0", "False", "False", "False", "False", "True", "0", "2", "0", "100", "0"}), Text.Encoding.UTF8)
+            End If
+            Dim shown = Form
+            shown.Show()
+            WaitFor(Function() shown.IsDisposed OrElse (shown.tcJHangman.SelectedIndex = 0 AndAlso shown.toolsJH.Enabled AndAlso Not shown.BgwLoadStatAndWords.IsBusy))
+            If Not shown.IsDisposed Then Return shown
+        Next
+        Throw New InvalidOperationException("The main form did not start.")
     End Function
 
     Public Sub WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 30)
@@ -66,6 +72,11 @@ Module Program
         f.txtGamer2.Text = name2
         f.txtGamer1.Text = name1
         f.btnStartGame.PerformClick()
+        ' Each category leaves one empty entry in the word list, and the program draws again only
+        ' once, so 1 word in about 121 here has no cells and a player would skip it. The tests take
+        ' the empty entries out, so that every word can be guessed.
+        f.loaded_words_list.RemoveAll(Function(w) w = "")
+        If f.tcJHangman.SelectedIndex = 1 AndAlso f.WordGame1 = "" Then f.SelectRandomWord()
         Application.DoEvents()
     End Sub
 
