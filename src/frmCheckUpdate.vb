@@ -87,11 +87,11 @@ Public Class frmCheckUpdate
     End Sub
 
     Private Sub llblNotes_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblNotes.LinkClicked
-        Process.Start("https://updates.example/news/jollyhangman")
+        OpenWithDesktop("https://updates.example/news/jollyhangman")
     End Sub
 
     Private Sub llblChangelog_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblChangelog.LinkClicked
-        Process.Start("https://updates.example/jollyhangman/changelog.html")
+        OpenWithDesktop("https://updates.example/jollyhangman/changelog.html")
     End Sub
 
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click

@@ -46,7 +46,7 @@ Module Program
         Do Until condition()
             If Now > until Then Throw New TimeoutException()
             Application.DoEvents()
-            Threading.Thread.Sleep(10)
+            Threading.Thread.Sleep(1)
         Loop
         Application.DoEvents()
     End Sub

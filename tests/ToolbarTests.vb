@@ -112,4 +112,17 @@ Public Class ToolbarTests
         Assert.Equal("https://author-site.example/jollyhangman/help.html", File.ReadAllLines(opened).Last())
     End Sub
 
+    <Fact>
+    Public Sub AboutShowsTheLicenceTextShippedBesideTheProgram()
+        Dim f = Program.Start()
+        Dim licence As String = Nothing
+        WhenOpen(Of AboutBox1)(Sub(d)
+                                   licence = d.rtbLicense.Text
+                                   d.Close()
+                               End Sub)
+        f.tsbAbout.PerformClick()
+        Assert.Contains("https://author-site.example/jollyhangman/", licence)
+        Assert.DoesNotContain("license.txt", licence)
+    End Sub
+
 End Class
