@@ -48,8 +48,8 @@ Public Class UpdateTests
                           For Each link In {dialog.llblNotes, dialog.llblChangelog}
                               GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                                   Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+                              WaitFor(Function() File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = If(link Is dialog.llblNotes, 1, 2))
                           Next
-                          WaitFor(Function() File.Exists(opened) AndAlso File.ReadAllLines(opened).Length = 2)
                           stillOpen = dialog.Visible AndAlso Not Program.Form.IsDisposed
                       End Sub)
         Assert.Equal({"1", "Доступна новая версия от 01.03.2027", "1.7.0", "1.8.0", "True"}, {d(0), d(2), d(3), d(4), d(5)})
