@@ -16,10 +16,11 @@ Public Class StartTests
         Dim f = Program.Start()
         Dim keys = f.pLetters.Controls.OfType(Of Button)().Select(Function(b) b.Text(0)).ToList()
         Assert.Equal(33, keys.Distinct().Count())
-        For Each box In {f.CategoryBox0, f.CategoryBox1, f.CategoryBox2, f.CategoryBox3, f.CategoryBox4, f.CategoryBox5,
-                         f.CategoryBox6, f.CategoryBox7, f.CategoryBox8, f.CategoryBox9, f.CategoryBox10, f.CategoryBox11}
-            Dim words = box.Text.Split(","c).Where(Function(w) w <> "").ToList()
-            Assert.True(words.Distinct().Count() >= 50, box.Name & ": " & words.Count)
+        Dim boxes = {f.CategoryBox0, f.CategoryBox1, f.CategoryBox2, f.CategoryBox3, f.CategoryBox4, f.CategoryBox5,
+                     f.CategoryBox6, f.CategoryBox7, f.CategoryBox8, f.CategoryBox9, f.CategoryBox10, f.CategoryBox11}
+        For category = 0 To 11
+            Dim words = boxes(category).Text.Split(","c).Where(Function(w) w <> "").ToList()
+            Assert.True(words.Distinct().Count() >= 50, "category " & category & ": " & words.Distinct().Count() & " words")
             Assert.All(words, Sub(w) Assert.True(w.Length >= 2 AndAlso w.Length <= 11 AndAlso w.All(Function(c) keys.Contains(c)), w))
         Next
     End Sub
