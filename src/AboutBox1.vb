@@ -15,16 +15,15 @@ Public NotInheritable Class AboutBox1
         LabelVersion.Text = "Версия " & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build
         LabelCopyright.Text = My.Application.Info.Copyright.ToString
         Try
-            ' The relative path resolves against the current working directory, not necessarily
-            ' the executable's folder.
-            Dim sr As New IO.StreamReader("license.txt")
+            ' The file is read from the executable's folder, whatever the working directory.
+            Dim sr As New IO.StreamReader(IO.Path.Combine(Application.StartupPath, "license.txt"))
             rtbLicense.Text = sr.ReadToEnd()
             sr.Close()
         Catch ex As IO.FileNotFoundException
             rtbLicense.Text = "Error: File license.txt not found / Файл license.txt не найден."
-        Catch
-            ' Any other read failure shows the same "not found" text.
-            rtbLicense.Text = "Error: File license.txt not found / Файл license.txt не найден."
+        Catch ex As Exception
+            ' Any other read failure shows its own text.
+            rtbLicense.Text = "Error: File license.txt could not be read / Файл license.txt не удалось прочитать: " & ex.Message
         End Try
     End Sub
 End Class

@@ -382,13 +382,14 @@ Public Class ClassAchievements
                     If Val(.lvStat.Items(i).SubItems(2).Text) = 10 Then
                         ' A counter of 10 marks a 10-word game. Once the flag is set, the icon
                         ' stays earned for the rest of the pass.
-                        If Val(.lvStat.Items(i).SubItems(6).Text) >= AchievementsCondition1 And Not AchievementsSuccess1 Then
+                        If Val(.lvStat.Items(i).SubItems(6).Text) >= AchievementsCondition1 And .lvStat.Items(i).SubItems(5).Text = .lbGamersList.SelectedItem.ToString And Not AchievementsSuccess1 Then
                             .lvAchievements.Items(0).ImageIndex = 0
                             AchievementsSuccess1 = True
                         End If
 
-                        ' The empty check skips slot 2 in single-player games.
-                        If Val(.lvStat.Items(i).SubItems(8).Text) >= AchievementsCondition1 And .lvStat.Items(i).SubItems(8).Text <> "" Then
+                        ' Each slot's score counts only for the player who sat in it. The empty check
+                        ' skips slot 2 in single-player games.
+                        If Val(.lvStat.Items(i).SubItems(8).Text) >= AchievementsCondition1 And .lvStat.Items(i).SubItems(8).Text <> "" And .lvStat.Items(i).SubItems(7).Text = .lbGamersList.SelectedItem.ToString Then
                             If Not AchievementsSuccess1 Then
                                 .lvAchievements.Items(0).ImageIndex = 0
                                 AchievementsSuccess1 = True
@@ -399,12 +400,12 @@ Public Class ClassAchievements
                     ' A counter of 100 marks a 100-word game, checked against the second
                     ' threshold.
                     If Val(.lvStat.Items(i).SubItems(2).Text) = 100 Then
-                        If Val(.lvStat.Items(i).SubItems(6).Text) >= AchievementsCondition2 And Not AchievementsSuccess2 Then
+                        If Val(.lvStat.Items(i).SubItems(6).Text) >= AchievementsCondition2 And .lvStat.Items(i).SubItems(5).Text = .lbGamersList.SelectedItem.ToString And Not AchievementsSuccess2 Then
                             .lvAchievements.Items(1).ImageIndex = 0
                             AchievementsSuccess2 = True
                         End If
 
-                        If Val(.lvStat.Items(i).SubItems(8).Text) >= AchievementsCondition2 And .lvStat.Items(i).SubItems(8).Text <> "" Then
+                        If Val(.lvStat.Items(i).SubItems(8).Text) >= AchievementsCondition2 And .lvStat.Items(i).SubItems(8).Text <> "" And .lvStat.Items(i).SubItems(7).Text = .lbGamersList.SelectedItem.ToString Then
                             If Not AchievementsSuccess2 Then
                                 .lvAchievements.Items(1).ImageIndex = 0
                                 AchievementsSuccess2 = True
@@ -416,10 +417,11 @@ Public Class ClassAchievements
                     'SubItems(25) СчетчикСловЯ1
                     'SubItems(26) СчетчикСловЯ2
 
-                    AllWordsStatByPlayer += Val(.lvStat.Items(i).SubItems(25).Text)
+                    If .lvStat.Items(i).SubItems(5).Text = .lbGamersList.SelectedItem.ToString Then AllWordsStatByPlayer += Val(.lvStat.Items(i).SubItems(25).Text)
 
-                    ' Adds the row's whole-word count from slot 1 and, when present, from slot 2.
-                    If .lvStat.Items(i).SubItems(26).Text <> "" Then
+                    ' Adds the whole-word count of the slot the player sat in; slot 2 is empty in
+                    ' single-player games.
+                    If .lvStat.Items(i).SubItems(26).Text <> "" And .lvStat.Items(i).SubItems(7).Text = .lbGamersList.SelectedItem.ToString Then
                         AllWordsStatByPlayer += Val(.lvStat.Items(i).SubItems(26).Text)
                     End If
 

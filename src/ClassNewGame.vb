@@ -205,8 +205,8 @@ Public Class ClassNewGame
             UName1 = .txtGamer1.Text.ToUpper.Trim(" ", ".", ",", "-", "!", "?", "%", "№", "(", ")", ":", ";", "^", "&", "*", "_", "+", "=", "/", "\", "<", ">", "[", "]", "{", "}", "$").Replace("Ё", "Е")
             UName2 = .txtGamer2.Text.ToUpper.Trim(" ", ".", ",", "-", "!", "?", "%", "№", "(", ")", ":", ";", "^", "&", "*", "_", "+", "=", "/", "\", "<", ">", "[", "]", "{", "}", "$").Replace("Ё", "Е")
 
-            .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male
-            .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male
+            .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : SeUser1 = 0
+            .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male : SeUser2 = 0
 
             ' InStr returns a position, and any non-zero position counts as a match. It is a
             ' substring search, so a name found inside a longer list entry also matches.
@@ -217,7 +217,7 @@ Public Class ClassNewGame
                 .pb2Avatar.BackgroundImage = My.Resources.female : .pb2AvatarRes.BackgroundImage = My.Resources.female : SeUser2 = 1
             End If
             ' The male check runs after the female one, so a name found in both lists ends up male
-            ' with SeUser 2. SeUser1 and SeUser2 are not reset here when neither list matches.
+            ' with SeUser 2. When neither list matches, SeUser stays 0 from the reset above.
             If InStr(NameMale, UName1, CompareMethod.Text) Then
                 .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : SeUser1 = 2
             End If
@@ -301,7 +301,7 @@ Public Class ClassNewGame
                     For i As Integer = 0 To .lbWords.SelectedItems.Count - 1 ' Заполняем список значениями
                         ValueList.Add(.lbWords.SelectedItems(i))
                     Next
-                    For i As Integer = 0 To .lbWords.Items.Count - 1
+                    For i As Integer = 0 To ValueList.Count - 1
                         ' Each category box holds its words separated by commas.
                         If ValueList(i) = "Нетематические" Then .loaded_words_list.AddRange(.CategoryBox0.Text.Split(","))
                         If ValueList(i) = "География" Then .loaded_words_list.AddRange(.CategoryBox1.Text.Split(","))
@@ -405,11 +405,12 @@ Public Class ClassNewGame
             If .iTypeMode = 0 Then
                 Select Case AverageScoreGamer1
                     ' Higher averages give higher levels. This matches StartNewGame, where the
-                    ' hardest button maps to DifficultLevel 5.
+                    ' hardest button maps to DifficultLevel 5. Each range starts where the one
+                    ' before ends, and the first match wins: 5 gives 1 and 5.5 gives 2.
                     Case 0 To 5 : .DifficultLevel = 1
-                    Case 6 To 10 : .DifficultLevel = 2
-                    Case 11 To 15 : .DifficultLevel = 3
-                    Case 16 To 20 : .DifficultLevel = 4
+                    Case 5 To 10 : .DifficultLevel = 2
+                    Case 10 To 15 : .DifficultLevel = 3
+                    Case 15 To 20 : .DifficultLevel = 4
                     Case Is > 20 : .DifficultLevel = 5
                 End Select
             End If
@@ -419,18 +420,18 @@ Public Class ClassNewGame
                 If AverageScoreGamer1 >= AverageScoreGamer2 Then
                     Select Case AverageScoreGamer1
                         Case 0 To 5 : .DifficultLevel = 1
-                        Case 6 To 10 : .DifficultLevel = 2
-                        Case 11 To 15 : .DifficultLevel = 3
-                        Case 16 To 20 : .DifficultLevel = 4
+                        Case 5 To 10 : .DifficultLevel = 2
+                        Case 10 To 15 : .DifficultLevel = 3
+                        Case 15 To 20 : .DifficultLevel = 4
                         Case Is > 20 : .DifficultLevel = 5
                     End Select
                 End If
                 If AverageScoreGamer1 < AverageScoreGamer2 Then
                     Select Case AverageScoreGamer2
                         Case 0 To 5 : .DifficultLevel = 1
-                        Case 6 To 10 : .DifficultLevel = 2
-                        Case 11 To 15 : .DifficultLevel = 3
-                        Case 16 To 20 : .DifficultLevel = 4
+                        Case 5 To 10 : .DifficultLevel = 2
+                        Case 10 To 15 : .DifficultLevel = 3
+                        Case 15 To 20 : .DifficultLevel = 4
                         Case Is > 20 : .DifficultLevel = 5
                     End Select
                 End If

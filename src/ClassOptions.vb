@@ -44,12 +44,18 @@ Public Class ClassOptions
                 .numCountGameRounds.Value = sRead(12)
                 bHelpDocSource = sRead(13)
             Catch ex As Exception
-                Dim sRead As String() = IO.File.ReadAllLines(sPathOptions, System.Text.Encoding.UTF8)
-                bSounds = (sRead(0))
-                .txtGamer1.Text = (sRead(1))
-                .txtGamer2.Text = (sRead(2))
-                BackgroundNum = (sRead(3))
-                CheckUpdate = (sRead(4))
+                ' Lines 0–4 keep what the file holds, as far as it can be read; a missing file,
+                ' line or value leaves the start's defaults for the rest.
+                bSounds = True : .txtGamer1.Text = "" : .txtGamer2.Text = "" : BackgroundNum = 0 : CheckUpdate = False
+                Try
+                    Dim sRead As String() = IO.File.ReadAllLines(sPathOptions, System.Text.Encoding.UTF8)
+                    bSounds = (sRead(0))
+                    .txtGamer1.Text = (sRead(1))
+                    .txtGamer2.Text = (sRead(2))
+                    BackgroundNum = (sRead(3))
+                    CheckUpdate = (sRead(4))
+                Catch
+                End Try
                 bAutoDifficult = False
                 bAnimation = True
                 ShowScreenBoard = False

@@ -91,6 +91,8 @@ Public Class FrmAllLetters
     End Sub
 
     Private Sub FrmAllLetters_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' dpiK has already been read from it.
+        dpi.Dispose()
 
         With FrmHangman
 

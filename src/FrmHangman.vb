@@ -11,7 +11,7 @@ Partial Public Class FrmHangman
     ''' The path is joined by string concatenation, so it needs the leading backslash.
     ''' </summary>
     Public sPathStat As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "") + "\JollyHangman\stat.txt"
-    Public sPathHelpOffline As String = "jollyhangman1-7-help.pdf"
+    Public sPathHelpOffline As String = IO.Path.Combine(Application.StartupPath, "jollyhangman1-7-help.pdf")
     Public sPathUpdateExe As String = IO.Path.GetTempPath + "JollyHangman-update.exe"
     Public cStat As New ClassStat
     Public cSounds As New ClassSounds
@@ -72,7 +72,9 @@ Partial Public Class FrmHangman
         With lvStat.Columns
             ' 96 DPI is the 100% baseline. At 144 DPI the factor is 1.5, so a 140-pixel column
             ' becomes 210.
-            dpiScale = CreateGraphics().DpiX / 96
+            Using g As Graphics = CreateGraphics()
+                dpiScale = g.DpiX / 96
+            End Using
             .Item(0).Width = Math.Round(45 * dpiScale, 0)
             .Item(1).Width = Math.Round(140 * dpiScale, 0)
             .Item(2).Width = Math.Round(65 * dpiScale, 0)

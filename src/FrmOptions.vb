@@ -131,11 +131,12 @@ Public Class FrmOptions
                 MsgBox("Резервная копия не создана. Возможно, вы не выбрали папку сохранения.", MsgBoxStyle.Exclamation, "Ошибка")
             End If
 
-        Catch
+        Catch ex As Exception
+            MsgBox("Резервная копия не создана. " & ex.Message, MsgBoxStyle.Exclamation, "Ошибка")
         End Try
     End Sub
     Private Sub BtnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click
-        ' Any exception ends the handler silently, with neither message shown.
+        ' Any exception ends the handler with the failure message and the exception's text.
         Try
             With ofdRecovery
                 .CheckFileExists = True
@@ -147,6 +148,15 @@ Public Class FrmOptions
                 ' other name, or a cancelled dialog, ends in the failure message. Because "And"
                 ' evaluates both sides, the name is checked even after a cancel.
                 If .ShowDialog() = DialogResult.OK And Path.GetFileName(.FileName).StartsWith("JollyHangman1_") Then
+                    ' The archive is read through first, so one that is damaged or unreadable
+                    ' throws while the data is still in place.
+                    Using archive As ZipArchive = ZipFile.OpenRead(.FileName)
+                        For Each entry As ZipArchiveEntry In archive.Entries
+                            Using data As Stream = entry.Open()
+                                data.CopyTo(Stream.Null)
+                            End Using
+                        Next
+                    End Using
                     ' The whole JollyHangman folder under the user's AppData is removed
                     ' recursively and recreated empty before unpacking, so no old files stay
                     ' beside the restored ones.
@@ -170,7 +180,8 @@ Public Class FrmOptions
                     MsgBox("Данные не восстановлены. Возможно, файл резервной копии поврежден.", MsgBoxStyle.Exclamation, "Ошибка")
                 End If
             End With
-        Catch
+        Catch ex As Exception
+            MsgBox("Данные не восстановлены. " & ex.Message, MsgBoxStyle.Exclamation, "Ошибка")
         End Try
 
     End Sub

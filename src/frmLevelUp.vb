@@ -87,6 +87,8 @@ Public Class frmLevelUp
 
         '----------------------------------------
         '   ПРЕДСМЕРТНЫЕ СУДОРОГИ
+        ' The fonts that a tick replaces are freed below.
+        Dim oldFont3 As Font = lblLevelUp3.Font : Dim oldFont5 As Font = lblLevelUp5.Font
         Select Case iAnim
 
             ' Ten 20-tick swings of 1 point each: the number shrinks from 72 to 52 and grows back
@@ -132,6 +134,8 @@ Public Class frmLevelUp
             Case 146 To 155
                 lblLevelUp5.Font = New System.Drawing.Font("Segoe UI Semilight", lblLevelUp5.Font.Size + 1, FontStyle.Regular)
         End Select
+        If lblLevelUp3.Font IsNot oldFont3 Then oldFont3.Dispose()
+        If lblLevelUp5.Font IsNot oldFont5 Then oldFont5.Dispose()
 
 
         '------------------------

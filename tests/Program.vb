@@ -52,19 +52,30 @@ Module Program
     End Sub
 
     ''' <summary>
-    ''' Runs act on the first form of type T that opens, such as a modal dialog, from a timer of the
+    ''' Runs act on the last form of type T that opens, such as a modal dialog, from a timer of the
     ''' dialog's loop: once ready(form) holds, or after 30 seconds.
     ''' </summary>
     Public Sub WhenOpen(Of T As Form)(act As Action(Of T), Optional ready As Func(Of T, Boolean) = Nothing)
         Dim poll As New Timer With {.Interval = 50}
         Dim until As Date = Now.AddSeconds(30)
         AddHandler poll.Tick, Sub()
-                                  Dim open = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(d) d.Visible)
+                                  Dim open = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(d) d.Visible)
                                   If open Is Nothing OrElse (ready IsNot Nothing AndAlso Not ready(open) AndAlso Now < until) Then Exit Sub
                                   poll.Dispose()
                                   act(open)
                               End Sub
         poll.Start()
+    End Sub
+
+    ''' <summary>Runs act in another working folder, as when the program is started from a shortcut.</summary>
+    Public Sub FromAnotherFolder(act As Action)
+        Dim startFolder = Environment.CurrentDirectory
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Try
+            act()
+        Finally
+            Environment.CurrentDirectory = startFolder
+        End Try
     End Sub
 
     ''' <summary>Types the names and presses "Играть".</summary>

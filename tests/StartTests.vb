@@ -9,6 +9,9 @@ Public Class StartTests
         Assert.Contains("ВЕРТОЛЕТ,", f.CategoryBox11.Text.Replace("Ё", "Е"))
         Assert.Equal(0, f.tcJHangman.SelectedIndex)
         Assert.StartsWith("Вы играете в одиночку.", f.lblDescriptionGame.Text)
+        ' Settings cut short keep the lines they have and take the defaults for the rest
+        f = Program.Start(optionLines:={"False", "Анна"})
+        Assert.Equal({"False", "Анна", "2", "100"}, {f.cOptions.bSounds.ToString, f.txtGamer1.Text, f.cOptions.bSelectedDifficult.ToString, f.numCountGameRounds.Value.ToString})
     End Sub
 
     <Fact>

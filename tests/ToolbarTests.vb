@@ -54,6 +54,13 @@ Public Class ToolbarTests
         f.lbGamersList.SelectedIndex = 1
         Assert.Equal("Иван", f.lblAchievementsGamerName.Text)
         Assert.Equal("1", f.lblCurrentLevel.Text)
+        ' In a two-player game each earns by their own score (700 for 10 words) and whole words (10)
+        f = Program.Start(statLines:={"4|01.01.2026 10:00:00|10|Спорт|Низкая|Анна|800|Иван|100|5|0|5|0|0|2|01.01.0001 0:02:00|01.01.0001 0:02:00|01.01.0001 0:04:00|2|2|0|0|0|10|0|10|0"})
+        f.tsbAchievements.PerformClick()
+        WaitFor(Function() f.tcJHangman.SelectedIndex = 3)
+        Assert.Equal({0, 0}, {f.lvAchievements.Items(0).ImageIndex, f.lvAchievements.Items(2).ImageIndex})
+        f.lbGamersList.SelectedItem = "Иван"
+        Assert.Equal({1, 1}, {f.lvAchievements.Items(0).ImageIndex, f.lvAchievements.Items(2).ImageIndex})
     End Sub
 
     <Fact>
@@ -96,6 +103,26 @@ Public Class ToolbarTests
         f.tsbOptions.PerformClick()
         Assert.Matches("^JollyHangman1_\d{4}-\d{1,2}-\d{1,2}\.zip$", Path.GetFileName(Directory.GetFiles(backupFolder).Single()))
         Assert.Contains("|Анна|", restored)
+        ' A damaged archive picked in the import dialog is reported, and the data stays
+        Dim damaged = Path.Combine(backupFolder, "JollyHangman1_damaged.zip")
+        File.WriteAllText(damaged, "PK not a zip")
+        Dim caption As String = Nothing
+        WhenOpen(Of FrmOptions)(Sub(d)
+                                    WhenOpen(Of Form)(Sub(picker)
+                                                          WhenOpen(Of Form)(Sub(message)
+                                                                                caption = message.Text
+                                                                                message.Close()
+                                                                            End Sub, Function(message) message IsNot picker)
+                                                          picker.Controls.OfType(Of ComboBox)().Single(Function(c) c.Text = "OpenFileDialog1").Text = damaged
+                                                          picker.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Open").PerformClick()
+                                                      End Sub, Function(picker) picker.Text = d.ofdRecovery.Title)
+                                    d.tcOptions.SelectedTab = d.tpInterface
+                                    d.btnImport.PerformClick()
+                                    d.Close()
+                                End Sub)
+        f.tsbOptions.PerformClick()
+        Assert.Equal("Ошибка", caption)
+        Assert.Contains("|Анна|", File.ReadAllText(Path.Combine(DataFolder, "stat.txt")))
     End Sub
 
     <Fact>
@@ -103,9 +130,12 @@ Public Class ToolbarTests
         Dim opened = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
         File.Delete(opened)
         Dim f = Program.Start()
-        f.tsbHelp.PerformClick()
-        WaitFor(Function() File.Exists(opened))
-        Assert.EndsWith("jollyhangman1-7-help.pdf", File.ReadAllLines(opened).Last())
+        FromAnotherFolder(Sub()
+                              f.tsbHelp.PerformClick()
+                              WaitFor(Function() File.Exists(opened))
+                              Assert.EndsWith("jollyhangman1-7-help.pdf", File.ReadAllLines(opened).Last())
+                              Assert.True(File.Exists(File.ReadAllLines(opened).Last()))
+                          End Sub)
         f.cOptions.bHelpDocSource = 1
         f.btnRules.PerformClick()
         WaitFor(Function() File.ReadAllLines(opened).Length = 2)
@@ -120,7 +150,7 @@ Public Class ToolbarTests
                                    licence = d.rtbLicense.Text
                                    d.Close()
                                End Sub)
-        f.tsbAbout.PerformClick()
+        FromAnotherFolder(Sub() f.tsbAbout.PerformClick())
         Assert.Contains("https://author-site.example/jollyhangman/", licence)
         Assert.DoesNotContain("license.txt", licence)
     End Sub
