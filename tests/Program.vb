@@ -84,8 +84,8 @@ Module Program
         f.txtGamer1.Text = name1
         f.btnStartGame.PerformClick()
         ' Each category leaves one empty entry in the word list, and the program draws again only
-        ' once, so 1 word in about 121 here has no cells and a player would skip it. The tests take
-        ' the empty entries out, so that every word can be guessed.
+        ' once, so 1 word in about 3,700 from one category has no cells and a player would skip it.
+        ' The tests take the empty entries out, so that every word can be guessed.
         f.loaded_words_list.RemoveAll(Function(w) w = "")
         If f.tcJHangman.SelectedIndex = 1 AndAlso f.WordGame1 = "" Then f.SelectRandomWord()
         Application.DoEvents()
