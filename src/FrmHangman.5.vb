@@ -9,7 +9,7 @@ Partial Class FrmHangman
         Public StatItem As System.Windows.Forms.ListViewItem
         Public WordList As String()
         Public Owner As FrmHangman
-        Public Loader As VoidCallback
+        Public Loader As MethodInvoker
 
         ''' <summary>
         ''' Copies only StatItem and WordList; Owner and Loader stay Nothing, and a Nothing argument

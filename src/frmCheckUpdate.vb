@@ -17,13 +17,13 @@ Public Class frmCheckUpdate
 
     Private Sub bgwCheckUpdate_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwCheckUpdate.DoWork
         Try
-            Me.Invoke(New VoidCallback(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                            tcCheckUpdate.SelectedIndex = 0
                                            lblProgress.Text = "Соединение с сервером обновлений..."
                                        End Sub))
             My.Computer.Network.Ping("updates.example")
             Try
-                Me.Invoke(New VoidCallback(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
                                                tcCheckUpdate.SelectedIndex = 0
                                                lblProgress.Text = "Получение информации об обновлениях..."
                                            End Sub))
@@ -37,7 +37,7 @@ Public Class frmCheckUpdate
                     bRev = CByte(myNode.SelectSingleNode("revision").InnerText)
                 Next
                 If bMajor = My.Application.Info.Version.Major And bMinor = My.Application.Info.Version.Minor And bRev = My.Application.Info.Version.Build Then
-                    Me.Invoke(New VoidCallback(Sub()
+                    Me.Invoke(New MethodInvoker(Sub()
                                                    lblStatusCheckUpdate.Text = "Нет доступных обновлений"
                                                    lblLastVersion.Text = lblYourVersion.Text
                                                    btnUpdate.Visible = False
@@ -50,7 +50,7 @@ Public Class frmCheckUpdate
                                                    tcCheckUpdate.SelectedIndex = 1
                                                End Sub))
                 ElseIf Not bMajor = Nothing Then
-                    Me.Invoke(New VoidCallback(Sub()
+                    Me.Invoke(New MethodInvoker(Sub()
                                                    lblStatusCheckUpdate.Text = "Доступна новая версия от " & sAppDate
                                                    lblLastVersion.Text = bMajor & "." & bMinor & "." & bRev
                                                    btnUpdate.Visible = True
@@ -63,19 +63,19 @@ Public Class frmCheckUpdate
                                                    tcCheckUpdate.SelectedIndex = 1
                                                End Sub))
                 Else
-                    Me.Invoke(New VoidCallback(Sub()
+                    Me.Invoke(New MethodInvoker(Sub()
                                                    tcCheckUpdate.SelectedIndex = 0
                                                    lblProgress.Text = "Неизвестная ошибка."
                                                End Sub))
                 End If
             Catch ex As Exception
-                Me.Invoke(New VoidCallback(Sub()
+                Me.Invoke(New MethodInvoker(Sub()
                                                tcCheckUpdate.SelectedIndex = 0
                                                lblProgress.Text = "Информация об обновлениях временно недоступна."
                                            End Sub))
             End Try
         Catch ex As Exception
-            Me.Invoke(New VoidCallback(Sub()
+            Me.Invoke(New MethodInvoker(Sub()
                                            tcCheckUpdate.SelectedIndex = 0
                                            lblProgress.Text = "Нет соединения с сервером обновлений."
                                        End Sub))
