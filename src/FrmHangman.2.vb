@@ -5,8 +5,6 @@ Imports System.Text
 Partial Public Class FrmHangman
     Inherits System.Windows.Forms.Form
 
-    'Является обязательной для конструктора форм Windows Forms
-
 #Region "Update and Achievement section"
 
     ''' <summary>

@@ -53,7 +53,14 @@ Partial Class FrmHangman
     Public NumCountGameRoundsL10n As String
     Public WordsCounterStatByPlayerL10n As String
     Public AnimStep As Integer
+    'Является обязательной для конструктора форм Windows Forms
     Dim components As System.ComponentModel.IContainer
+
+    '-------------------------------------
+    '-------------------------------------
+    ' Controls for Main Form
+    '-------------------------------------
+    '-------------------------------------
     Friend WithEvents pbHangman As PictureBox
     Friend WithEvents pLetters As Panel
     Friend WithEvents cmd4 As Button

@@ -1,4 +1,0 @@
-Partial Class FrmHangman
-    Inherits System.Windows.Forms.Form
-
-End Class
