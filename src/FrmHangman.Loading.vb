@@ -24,17 +24,17 @@ Partial Public Class FrmHangman
 
             ' Each line of the statistics file becomes one row. An empty file leaves the list
             ' empty and hides the statistics buttons below.
-            Dim WordList As String() = System.IO.File.ReadAllLines(.sPathStat, Encoding.UTF8)
+            Dim StatLines As String() = System.IO.File.ReadAllLines(.sPathStat, Encoding.UTF8)
             Dim SplitItems As String()
             Dim StatItem As ListViewItem
 
             Invoke(Sub() .lvStat.Items.Clear())
 
             'Заполнение
-            For El = 0 To WordList.Count - 1
+            For El = 0 To StatLines.Count - 1
                 ' A line needs at least 27 "|"-separated fields (indexes 0 to 26), or the indexing
                 ' below throws.
-                SplitItems = WordList(El).Split("|")
+                SplitItems = StatLines(El).Split("|")
                 StatItem = New ListViewItem(SplitItems(0))
                 StatItem.SubItems.Add(SplitItems(1))
                 StatItem.SubItems.Add(SplitItems(2))
@@ -68,17 +68,17 @@ Partial Public Class FrmHangman
             Next
             'Работа с заполнением категорий
             'Заполнение категорий
-            Dim Temp As New TextBox
+            Dim WordsBase As New TextBox
 
-            Temp.Text = My.Resources.jh_words_base
+            WordsBase.Text = My.Resources.jh_words_base
 
             Dim ListLine As String()
 
             'Каждая строка цикла
-            For El = 0 To Temp.Lines.Count - 2
+            For El = 0 To WordsBase.Lines.Count - 2
                 ' Each line is "word|category". A line without "|" throws here. Categories other
                 ' than "0" to "11" add no word but are still counted below.
-                ListLine = Temp.Lines(El).Split("|")
+                ListLine = WordsBase.Lines(El).Split("|")
                 Select Case ListLine(1)
                     Case "0"
                         ' Words are comma-terminated, e.g. "cat,dog,".

@@ -49,13 +49,13 @@ Public Class FrmMoreStat
         Dim sVal As String
         Try
             With FrmHangman.lvStat
-                Dim tsam As Date
+                Dim tspAll As Date
                 ' Column 17 holds the total game time as a Date. Only minutes and seconds are
                 ' shown, so any hours are dropped.
-                tsam = CDate(.Items(FrmHangman.StMore).SubItems(17).Text)
+                tspAll = CDate(.Items(FrmHangman.StMore).SubItems(17).Text)
                 lblNumber.Text = "Игра № " & .Items(FrmHangman.StMore).SubItems(0).Text
                 lblRounds.Text = .Items(FrmHangman.StMore).SubItems(2).Text
-                lblAllTime.Text = Format(tsam, "mm:ss")
+                lblAllTime.Text = Format(tspAll, "mm:ss")
                 lblDateTime.Text = .Items(FrmHangman.StMore).SubItems(1).Text
                 lblCategory.Text = .Items(FrmHangman.StMore).SubItems(3).Text
                 lblDifficult.Text = .Items(FrmHangman.StMore).SubItems(4).Text
