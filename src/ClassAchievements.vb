@@ -59,9 +59,9 @@ Public Class ClassAchievements
             'SubItems(6) ScoreGamer1
             'SubItems(7) GamerName2
             'SubItems(8) ScoreGamer2
-            'SubItems(9) LetterCountGamer1
-            'SubItems(10) LetterCountGamer2
-            'SubItems(11) LetterCountGamer2
+            'SubItems(9) WinsGamer1
+            'SubItems(10) LooseGamer1
+            'SubItems(11) WinsGamer2
 
             For i As Integer = 0 To .lvStat.Items.Count - 1
 
@@ -92,8 +92,8 @@ Public Class ClassAchievements
                 If .lvStat.Items(i).SubItems(5).Text = .lbGamersList.SelectedItem.ToString Or .lvStat.Items(i).SubItems(7).Text = .lbGamersList.SelectedItem.ToString Then
                     .lblAchievementsGamerName.Text = .lbGamersList.SelectedItem.ToString
 
-                    'SubItems(18) ГолосИгрок1
-                    'SubItems(19) ГолосИгрок2
+                    'SubItems(18) ПолИгрок1
+                    'SubItems(19) ПолИгрок2
 
                     If .lvStat.Items(i).SubItems(5).Text = .lbGamersList.SelectedItem.ToString Then
                         ' "1" selects the female picture and any other value the male one. The

@@ -13,8 +13,8 @@ Public Class ClassNewGame
     Public NameFemale As String
     Public NameMale As String
     Public WelcomeIntro As String
-    Public SeUser1 As Byte
-    Public SeUser2 As Byte
+    Public GenderUser1 As Byte
+    Public GenderUser2 As Byte
     Public strDesc1 As String
     Public strDesc2 As String
     Public strDesc3 As String
@@ -205,24 +205,24 @@ Public Class ClassNewGame
             UName1 = .txtGamer1.Text.ToUpper.Trim(" ", ".", ",", "-", "!", "?", "%", "№", "(", ")", ":", ";", "^", "&", "*", "_", "+", "=", "/", "\", "<", ">", "[", "]", "{", "}", "$").Replace("Ё", "Е")
             UName2 = .txtGamer2.Text.ToUpper.Trim(" ", ".", ",", "-", "!", "?", "%", "№", "(", ")", ":", ";", "^", "&", "*", "_", "+", "=", "/", "\", "<", ">", "[", "]", "{", "}", "$").Replace("Ё", "Е")
 
-            .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : SeUser1 = 0
-            .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male : SeUser2 = 0
+            .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : GenderUser1 = 0
+            .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male : GenderUser2 = 0
 
             ' InStr returns a position, and any non-zero position counts as a match. It is a
             ' substring search, so a name found inside a longer list entry also matches.
             If InStr(NameFemale, UName1, CompareMethod.Text) Then
-                .pb1Avatar.BackgroundImage = My.Resources.female : .pb1AvatarRes.BackgroundImage = My.Resources.female : SeUser1 = 1
+                .pb1Avatar.BackgroundImage = My.Resources.female : .pb1AvatarRes.BackgroundImage = My.Resources.female : GenderUser1 = 1
             End If
             If InStr(NameFemale, UName2, CompareMethod.Text) Then
-                .pb2Avatar.BackgroundImage = My.Resources.female : .pb2AvatarRes.BackgroundImage = My.Resources.female : SeUser2 = 1
+                .pb2Avatar.BackgroundImage = My.Resources.female : .pb2AvatarRes.BackgroundImage = My.Resources.female : GenderUser2 = 1
             End If
             ' The male check runs after the female one, so a name found in both lists ends up male
-            ' with SeUser 2. When neither list matches, SeUser stays 0 from the reset above.
+            ' with GenderUser 2. When neither list matches, GenderUser stays 0 from the reset above.
             If InStr(NameMale, UName1, CompareMethod.Text) Then
-                .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : SeUser1 = 2
+                .pb1Avatar.BackgroundImage = My.Resources.male : .pb1AvatarRes.BackgroundImage = My.Resources.male : GenderUser1 = 2
             End If
             If InStr(NameMale, UName2, CompareMethod.Text) Then
-                .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male : SeUser2 = 2
+                .pb2Avatar.BackgroundImage = My.Resources.male : .pb2AvatarRes.BackgroundImage = My.Resources.male : GenderUser2 = 2
             End If
 
             Select Case Now.Hour

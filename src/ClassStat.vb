@@ -74,7 +74,7 @@ Public Class ClassStat
                     lvi.SubItems.Add(.TimeFull1.ToString())
                     lvi.SubItems.Add("")
                     lvi.SubItems.Add(.TimeFull.ToString())
-                    lvi.SubItems.Add(.cNewGame.SeUser1.ToString())
+                    lvi.SubItems.Add(.cNewGame.GenderUser1.ToString())
                     lvi.SubItems.Add("")
                     lvi.SubItems.Add(.iTypeMode.ToString())
                     lvi.SubItems.Add(.SkippedCount1.ToString())
@@ -98,8 +98,8 @@ Public Class ClassStat
                     lvi.SubItems.Add(.TimeFull1.ToString()) 'время на отгадывание для первого игрока
                     lvi.SubItems.Add(.TimeFull2.ToString()) 'время на отгадывание для второго игрока
                     lvi.SubItems.Add(.TimeFull.ToString()) 'общее время на игру
-                    lvi.SubItems.Add(.cNewGame.SeUser1.ToString()) 'кол-во букв без ошибок (для картинки) для первого игрока
-                    lvi.SubItems.Add(.cNewGame.SeUser2.ToString()) 'кол-во букв без ошибок (для картинки) для второго игрока
+                    lvi.SubItems.Add(.cNewGame.GenderUser1.ToString()) 'пол первого игрока (1 - женский, 2 - мужской; для картинки)
+                    lvi.SubItems.Add(.cNewGame.GenderUser2.ToString()) 'пол второго игрока (1 - женский, 2 - мужской; для картинки)
                     lvi.SubItems.Add(.iTypeMode.ToString()) 'режим игры (0-однопользовательская/1-двухпользовательская)
                     lvi.SubItems.Add(.SkippedCount1.ToString()) 'количество пропущенных раундов для первого игрока
                     lvi.SubItems.Add(.SkippedCount2.ToString()) 'количество пропущенных раундов для второго игрока

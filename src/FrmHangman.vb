@@ -285,13 +285,13 @@ Partial Public Class FrmHangman
                     If WhoGamer = 1 Then
                         ' The values 1 and 2 pick the feminine or masculine verb ending. Any other
                         ' value leaves the earlier message in place.
-                        If cNewGame.SeUser1 = 1 Then lblMessage.Text = GamerName1 + " проиграла!"
-                        If cNewGame.SeUser1 = 2 Then lblMessage.Text = GamerName1 + " проиграл!"
+                        If cNewGame.GenderUser1 = 1 Then lblMessage.Text = GamerName1 + " проиграла!"
+                        If cNewGame.GenderUser1 = 2 Then lblMessage.Text = GamerName1 + " проиграл!"
                         LooseCount += 1
                         lblLoose1.Text = LooseCount.ToString()
                     Else
-                        If cNewGame.SeUser2 = 1 Then lblMessage.Text = GamerName2 + " проиграла!"
-                        If cNewGame.SeUser2 = 2 Then lblMessage.Text = GamerName2 + " проиграл!"
+                        If cNewGame.GenderUser2 = 1 Then lblMessage.Text = GamerName2 + " проиграла!"
+                        If cNewGame.GenderUser2 = 2 Then lblMessage.Text = GamerName2 + " проиграл!"
                         LooseCount2 += 1
                         lblLoose2.Text = LooseCount2.ToString()
                     End If
