@@ -13,7 +13,7 @@ Public NotInheritable Class AboutBox1
 
     Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LabelVersion.Text = "Версия " & My.Application.Info.Version.Major.ToString & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build
-        LabelCopyright.Text = My.Application.Info.Copyright.ToString
+        LabelCopyright.Text = My.Application.Info.Copyright
         Try
             ' The file is read from the executable's folder, whatever the working directory.
             Dim sr As New IO.StreamReader(IO.Path.Combine(Application.StartupPath, "license.txt"))

@@ -456,14 +456,14 @@ Public Class ClassAchievements
                         'SubItems(16) ВремяИгрок2
 
 
-                        AllTimeMin += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("01.01.0001 0:", "").Substring(0, 2).ToString)
-                        AllTimeSec += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("01.01.0001 0:", "").Substring(3, 2).ToString)
+                        AllTimeMin += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("01.01.0001 0:", "").Substring(0, 2))
+                        AllTimeSec += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("01.01.0001 0:", "").Substring(3, 2))
 
                         ' Slot 2 is read only when present, and it is assumed to use the same form
                         ' as slot 1, because only slot 1's text is tested.
                         If .lvStat.Items(i).SubItems(16).Text <> "" Then
-                            AllTimeMin += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("01.01.0001 0:", "").Substring(0, 2).ToString)
-                            AllTimeSec += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("01.01.0001 0:", "").Substring(3, 2).ToString)
+                            AllTimeMin += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("01.01.0001 0:", "").Substring(0, 2))
+                            AllTimeSec += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("01.01.0001 0:", "").Substring(3, 2))
                         End If
                     End If
 
@@ -472,12 +472,12 @@ Public Class ClassAchievements
                     ' positions after the prefix.
                     If .lvStat.Items(i).SubItems(15).Text.Contains("1/1/0001 12:") = True Then
 
-                        AllTimeMin += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("1/1/0001 12:", "").Substring(0, 2).ToString)
-                        AllTimeSec += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("1/1/0001 12:", "").Substring(3, 2).ToString)
+                        AllTimeMin += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("1/1/0001 12:", "").Substring(0, 2))
+                        AllTimeSec += CInt(.lvStat.Items(i).SubItems(15).Text.Replace("1/1/0001 12:", "").Substring(3, 2))
 
                         If .lvStat.Items(i).SubItems(16).Text <> "" Then
-                            AllTimeMin += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("1/1/0001 12:", "").Substring(0, 2).ToString)
-                            AllTimeSec += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("1/1/0001 12:", "").Substring(3, 2).ToString)
+                            AllTimeMin += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("1/1/0001 12:", "").Substring(0, 2))
+                            AllTimeSec += CInt(.lvStat.Items(i).SubItems(16).Text.Replace("1/1/0001 12:", "").Substring(3, 2))
                         End If
                     End If
 

@@ -27,12 +27,12 @@ Public Class ClassOptions
                 ' Each line is converted implicitly from text to Boolean or Byte. A missing line,
                 ' or text that will not convert, throws and sends the whole load to the Catch
                 ' block.
-                bSounds = (sRead(0))
-                .txtGamer1.Text = (sRead(1))
-                .txtGamer2.Text = (sRead(2))
-                BackgroundNum = (sRead(3))
-                CheckUpdate = (sRead(4))
-                bAutoDifficult = (sRead(5))
+                bSounds = sRead(0)
+                .txtGamer1.Text = sRead(1)
+                .txtGamer2.Text = sRead(2)
+                BackgroundNum = sRead(3)
+                CheckUpdate = sRead(4)
+                bAutoDifficult = sRead(5)
                 bAnimation = sRead(6)
                 ShowScreenBoard = sRead(7)
                 DefaultQwertyScreenBoard = sRead(8)
@@ -49,11 +49,11 @@ Public Class ClassOptions
                 bSounds = True : .txtGamer1.Text = "" : .txtGamer2.Text = "" : BackgroundNum = 0 : CheckUpdate = False
                 Try
                     Dim sRead As String() = IO.File.ReadAllLines(sPathOptions, System.Text.Encoding.UTF8)
-                    bSounds = (sRead(0))
-                    .txtGamer1.Text = (sRead(1))
-                    .txtGamer2.Text = (sRead(2))
-                    BackgroundNum = (sRead(3))
-                    CheckUpdate = (sRead(4))
+                    bSounds = sRead(0)
+                    .txtGamer1.Text = sRead(1)
+                    .txtGamer2.Text = sRead(2)
+                    BackgroundNum = sRead(3)
+                    CheckUpdate = sRead(4)
                 Catch
                 End Try
                 bAutoDifficult = False
@@ -158,7 +158,7 @@ Public Class ClassOptions
                     .cNewGame.SelectedButtonId_NewGame = 9
                 Case 3
                     ' Only the custom limit reads the round count from numCountGameRounds.
-                    .CountGameRounds = (.numCountGameRounds.Value)
+                    .CountGameRounds = .numCountGameRounds.Value
                     .cNewGame.SelectedButtonId_NewGame = 10
             End Select
 
@@ -196,20 +196,20 @@ Public Class ClassOptions
                 ' Index 13 gives 14 lines, 0–13, matching the indexes LoadOptions reads.
                 Dim arsLines(13) As String
                 ' Booleans are written as "True"/"False", which LoadOptions converts back.
-                arsLines(0) = (bSounds)
-                arsLines(1) = (.txtGamer1.Text)
-                arsLines(2) = (.txtGamer2.Text)
-                arsLines(3) = (BackgroundNum)
-                arsLines(4) = (CheckUpdate)
-                arsLines(5) = (bAutoDifficult)
-                arsLines(6) = (bAnimation)
-                arsLines(7) = (ShowScreenBoard)
-                arsLines(8) = (DefaultQwertyScreenBoard)
-                arsLines(9) = (bSelectedMode)
-                arsLines(10) = (bSelectedDifficult)
-                arsLines(11) = (bSelectedLimit)
-                arsLines(12) = (.numCountGameRounds.Value)
-                arsLines(13) = (bHelpDocSource)
+                arsLines(0) = bSounds
+                arsLines(1) = .txtGamer1.Text
+                arsLines(2) = .txtGamer2.Text
+                arsLines(3) = BackgroundNum
+                arsLines(4) = CheckUpdate
+                arsLines(5) = bAutoDifficult
+                arsLines(6) = bAnimation
+                arsLines(7) = ShowScreenBoard
+                arsLines(8) = DefaultQwertyScreenBoard
+                arsLines(9) = bSelectedMode
+                arsLines(10) = bSelectedDifficult
+                arsLines(11) = bSelectedLimit
+                arsLines(12) = .numCountGameRounds.Value
+                arsLines(13) = bHelpDocSource
                 ' Any write failure, such as a missing JollyHangman folder, is swallowed and the
                 ' settings are simply not saved.
                 IO.File.WriteAllLines(sPathOptions, arsLines, System.Text.Encoding.UTF8)

@@ -80,7 +80,7 @@ Public Class FrmMoreStat
                 ' 1:40 gives 6 per second. That beats 3, 4 and 5 but not 6 or 7, so three stars
                 ' show. Difficulty text matching no case lights none.
                 For i As Integer = 0 To 4
-                sVal = CStr(.Items(FrmHangman.StMore).SubItems(4).Text)
+                sVal = .Items(FrmHangman.StMore).SubItems(4).Text
                 Select Case sVal
                     Case "Очень низкая"
                         ' Hours in tsp1 are ignored. With a time of 0:00 the Double division gives
@@ -137,7 +137,7 @@ Public Class FrmMoreStat
 
                         ' Same rule as player 1, using column 8 and tsp2.
                         For i As Integer = 0 To 4
-                sVal = CStr(.Items(FrmHangman.StMore).SubItems(4).Text)
+                sVal = .Items(FrmHangman.StMore).SubItems(4).Text
                 Select Case sVal
                     Case "Очень низкая"
                         If Val(.Items(FrmHangman.StMore).SubItems(8).Text) / (tsp2.Minute * 60 + tsp2.Second) > i + 5 Then

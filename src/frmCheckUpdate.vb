@@ -101,7 +101,7 @@ Public Class frmCheckUpdate
             WcExe.DownloadFileAsync(New Uri("https://updates.example/updates/jollyhangman/JollyHangman-update.exe"), FrmHangman.sPathUpdateExe)
         Catch ex As Exception
             tcCheckUpdate.SelectedIndex = 0
-            lblProgress.Text = ex.Message.ToString
+            lblProgress.Text = ex.Message
         End Try
     End Sub
 
