@@ -39,7 +39,7 @@ Public Class frmConfirm
                 FrmHangman.AnimStep = 0
                 ' Cases 1 to 3 all reset the animation to the same step and position, so keep them
                 ' in step.
-                FrmHangman.pbHangman.Location = New Point(0, 77)
+                FrmHangman.pbHangman.Location = New Point(0, FrmHangman.YLoc)
                 FrmHangman.tcJHangman.SelectedIndex = 0
                 FrmHangman.tsbNew.Visible = False
 
@@ -49,7 +49,7 @@ Public Class frmConfirm
                 FrmHangman.toolsJH.Enabled = False
                 FrmHangman.TimerAnimWin.Enabled = False
                 FrmHangman.AnimStep = 0
-                FrmHangman.pbHangman.Location = New Point(0, 77)
+                FrmHangman.pbHangman.Location = New Point(0, FrmHangman.YLoc)
                 ' The toolbar stays disabled while pending messages are processed here, so queued
                 ' toolbar clicks are not acted on before the tab switch.
                 Application.DoEvents()
@@ -63,7 +63,7 @@ Public Class frmConfirm
                 FrmHangman.tsbNew.Visible = True
                 FrmHangman.TimerAnimWin.Enabled = False
                 FrmHangman.AnimStep = 0
-                FrmHangman.pbHangman.Location = New Point(0, 77)
+                FrmHangman.pbHangman.Location = New Point(0, FrmHangman.YLoc)
                 Application.DoEvents()
                 ' RunWorkerAsync throws if the worker is already busy, so this case must not run
                 ' while an update is still in progress.

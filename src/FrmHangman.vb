@@ -653,8 +653,8 @@ Partial Public Class FrmHangman
     End Sub
 
     Dim RandomWord As New Random
-    ' Зазор между строками лейблов на основном экране
-    Dim YLoc As Integer = 77
+    ' Вертикальное положение картинки виселицы (pbHangman) на основном экране
+    Friend YLoc As Integer = 77
     ' Поля с текстом со вкладки "Слова в наборе"
     Friend CategoryBox0 As New TextBox
     Friend CategoryBox1 As New TextBox
