@@ -172,7 +172,6 @@ Partial Public Class FrmHangman
     End Sub
     ' Процедура определяет победу, проигрыш или продолжение раунда со сменой этапов изображения
     Sub ResultRound()
-        ' === Этап двадцать восьмой
         Dim arrLabelsToForeach() As Label = {lbl1, lbl2, lbl3, lbl4, lbl5, lbl6, lbl7, lbl8, lbl9, lbl10, lbl11}
         WinOrLoose = False
         ' В цикле проходим по слову с лейблами, узнаём сколько букв угаданы, а сколько нет
@@ -299,7 +298,6 @@ Partial Public Class FrmHangman
             cSounds.SoundSelector = 6
             cSounds.SoundEffects()
         End If
-        ' === Этап двадцать восьмой КОНЕЦ
     End Sub
     ''' <summary>
     ''' Each tick adds one second to the round time shown as mm:ss. It also turns the keyboard back

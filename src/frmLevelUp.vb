@@ -38,11 +38,11 @@ Public Class frmLevelUp
     '-------------------------------------------------------------------------
     Private Sub frmLevelUp_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' Without animation the timer never starts and the pop-up stays open until clicked.
-        If frmhangman.cOptions.bAnimation = True Then
+        If FrmHangman.cOptions.bAnimation = True Then
             'с анимацией
-            frmhangman.AnimStep = 0
+            FrmHangman.AnimStep = 0
             ' Stops the main form's win animation while this one runs.
-            frmhangman.TimerAnimWin.Enabled = False
+            FrmHangman.TimerAnimWin.Enabled = False
             TimerLevelUp.Enabled = True
         End If
 
