@@ -10,19 +10,19 @@ Public Class ClassExportImport
     Public Sub ZipBackup()
 
         ' Month and day are not zero-padded, so there is one archive name per calendar day.
-        Dim BtnNameZip As String = "\JollyHangman1_" & Now.Year.ToString() & "-" & Now.Month.ToString() & "-" & Now.Day.ToString() & ".zip"
+        Dim ZipName As String = "\JollyHangman1_" & Now.Year.ToString() & "-" & Now.Month.ToString() & "-" & Now.Day.ToString() & ".zip"
 
         Dim BackupPath As String = FrmOptions.sBackupPath
         Dim startPath As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "") & "\JollyHangman\"
 
-        Dim ZipFileExists As Boolean = File.Exists(BackupPath & BtnNameZip)
+        Dim ZipFileExists As Boolean = File.Exists(BackupPath & ZipName)
 
         ' When today's archive already exists nothing is written, and the earlier archive from the
         ' same day is kept.
         If ZipFileExists = False Then
             ' Without the base directory, entries sit at the archive root, matching the extraction
             ' target in UnZipBackup.
-            ZipFile.CreateFromDirectory(startPath, BackupPath & BtnNameZip, CompressionLevel.Optimal, False)
+            ZipFile.CreateFromDirectory(startPath, BackupPath & ZipName, CompressionLevel.Optimal, False)
         Else
             Exit Sub
         End If

@@ -47,9 +47,9 @@ Public Class FrmAllLetters
                 .lblMessage.Text = "Вы не смогли назвать слово целиком. Вычтено -100 баллов."
 
                 'Not all letters: Clean
-                Dim mi As Label() = {.lbl1, .lbl2, .lbl3, .lbl4, .lbl5, .lbl6, .lbl7, .lbl8, .lbl9, .lbl10, .lbl11}
+                Dim lblWord As Label() = {.lbl1, .lbl2, .lbl3, .lbl4, .lbl5, .lbl6, .lbl7, .lbl8, .lbl9, .lbl10, .lbl11}
                 For i As Integer = 0 To 10
-                    mi(i).Text = ""
+                    lblWord(i).Text = ""
                 Next
 
                 If .WhoGamer = 1 Then

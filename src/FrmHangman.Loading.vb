@@ -11,7 +11,7 @@ Partial Public Class FrmHangman
     ''' Runs on a worker thread, so every control change goes through Invoke. Tab 4 stays selected
     ''' until the final step sets tab 0, and TimerUpd waits for that switch.
     ''' </summary>
-    Private Sub BgwLoadStat_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BgwLoadStatAndWords.DoWork
+    Private Sub BgwLoadStatAndWords_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BgwLoadStatAndWords.DoWork
 
         'Загрузка
 

@@ -6,7 +6,7 @@ Imports System.Drawing.Drawing2D
 ''' </summary>
 Public Class FrmMoreStat
 
-    Private Sub Panel1Mode_Paint(sender As Object, e As PaintEventArgs) Handles panelStatMore1.Paint, panelStatMore2.Paint, panelStatMore3.Paint, panelStatMore4.Paint
+    Private Sub PanelStatMore_Paint(sender As Object, e As PaintEventArgs) Handles panelStatMore1.Paint, panelStatMore2.Paint, panelStatMore3.Paint, panelStatMore4.Paint
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
         'блокируем закраску клиентской области в черный цвет
         e.Graphics.FillRectangle(Brushes.WhiteSmoke, New Rectangle(0, 0, sender.width, sender.height))
