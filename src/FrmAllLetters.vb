@@ -193,8 +193,8 @@ Public Class FrmAllLetters
         Dim letters As ButtonChrome() = {btnA1, btnQ1, btnA2, btnQ2, btnA3, btnQ3, btnA4, btnQ4, btnA5, btnQ5, btnA6, btnQ6, btnA7, btnQ7, btnA8, btnQ8, btnA9, btnQ9, btnA10, btnQ10, btnA11, btnQ11, btnA12, btnQ12, btnA13, btnQ13, btnA14, btnQ14, btnA15, btnQ15, btnA16, btnQ16, btnA17, btnQ17, btnA18, btnQ18, btnA19, btnQ19, btnA20, btnQ20, btnA21, btnQ21, btnA22, btnQ22, btnA23, btnQ23, btnA24, btnQ24, btnA25, btnQ25, btnA26, btnQ26, btnA27, btnQ27, btnA28, btnQ28, btnA29, btnQ29, btnA30, btnQ30, btnA31, btnQ31, btnA32, btnQ32, btnA33, btnQ33}
 
         For i As Integer = 0 To 65
-            ' 11 matches MaxLength and the 11 letter labels on the main form.
-            If txtLetters.Text.Length >= 11 Then letters(i).Enabled = False Else letters(i).Enabled = True
+            ' MaxLength is 11, one character for each letter label on the main form.
+            If txtLetters.Text.Length >= txtLetters.MaxLength Then letters(i).Enabled = False Else letters(i).Enabled = True
         Next
 
     End Sub
