@@ -18,15 +18,15 @@ Public Class frmCheckUpdate
     Private Sub bgwCheckUpdate_DoWork(sender As Object, e As DoWorkEventArgs) Handles bgwCheckUpdate.DoWork
         Try
             Me.Invoke(New MethodInvoker(Sub()
-                                           tcCheckUpdate.SelectedIndex = 0
-                                           lblProgress.Text = "Соединение с сервером обновлений..."
-                                       End Sub))
+                                            tcCheckUpdate.SelectedIndex = 0
+                                            lblProgress.Text = "Соединение с сервером обновлений..."
+                                        End Sub))
             My.Computer.Network.Ping("updates.example")
             Try
                 Me.Invoke(New MethodInvoker(Sub()
-                                               tcCheckUpdate.SelectedIndex = 0
-                                               lblProgress.Text = "Получение информации об обновлениях..."
-                                           End Sub))
+                                                tcCheckUpdate.SelectedIndex = 0
+                                                lblProgress.Text = "Получение информации об обновлениях..."
+                                            End Sub))
                 Dim myXml As New XmlDocument
                 myXml.Load("https://updates.example/updates/jollyhangman/update.xml")
                 Dim myNodeList As XmlNodeList = myXml.DocumentElement.SelectNodes("/current")
@@ -38,47 +38,47 @@ Public Class frmCheckUpdate
                 Next
                 If bMajor = My.Application.Info.Version.Major And bMinor = My.Application.Info.Version.Minor And bRev = My.Application.Info.Version.Build Then
                     Me.Invoke(New MethodInvoker(Sub()
-                                                   lblStatusCheckUpdate.Text = "Нет доступных обновлений"
-                                                   lblLastVersion.Text = lblYourVersion.Text
-                                                   btnUpdate.Visible = False
-                                                   btnLater.Visible = False
-                                                   OK_Button.Visible = False
-                                                   Cancel_Button.Visible = False
-                                                   pboxChUpd2.Visible = False
-                                                   llblNotes.Visible = False
-                                                   llblChangelog.Visible = False
-                                                   tcCheckUpdate.SelectedIndex = 1
-                                               End Sub))
+                                                    lblStatusCheckUpdate.Text = "Нет доступных обновлений"
+                                                    lblLastVersion.Text = lblYourVersion.Text
+                                                    btnUpdate.Visible = False
+                                                    btnLater.Visible = False
+                                                    OK_Button.Visible = False
+                                                    Cancel_Button.Visible = False
+                                                    pboxChUpd2.Visible = False
+                                                    llblNotes.Visible = False
+                                                    llblChangelog.Visible = False
+                                                    tcCheckUpdate.SelectedIndex = 1
+                                                End Sub))
                 ElseIf Not bMajor = Nothing Then
                     Me.Invoke(New MethodInvoker(Sub()
-                                                   lblStatusCheckUpdate.Text = "Доступна новая версия от " & sAppDate
-                                                   lblLastVersion.Text = bMajor & "." & bMinor & "." & bRev
-                                                   btnUpdate.Visible = True
-                                                   btnLater.Visible = True
-                                                   OK_Button.Visible = True
-                                                   Cancel_Button.Visible = True
-                                                   pboxChUpd2.Visible = True
-                                                   llblNotes.Visible = True
-                                                   llblChangelog.Visible = True
-                                                   tcCheckUpdate.SelectedIndex = 1
-                                               End Sub))
+                                                    lblStatusCheckUpdate.Text = "Доступна новая версия от " & sAppDate
+                                                    lblLastVersion.Text = bMajor & "." & bMinor & "." & bRev
+                                                    btnUpdate.Visible = True
+                                                    btnLater.Visible = True
+                                                    OK_Button.Visible = True
+                                                    Cancel_Button.Visible = True
+                                                    pboxChUpd2.Visible = True
+                                                    llblNotes.Visible = True
+                                                    llblChangelog.Visible = True
+                                                    tcCheckUpdate.SelectedIndex = 1
+                                                End Sub))
                 Else
                     Me.Invoke(New MethodInvoker(Sub()
-                                                   tcCheckUpdate.SelectedIndex = 0
-                                                   lblProgress.Text = "Неизвестная ошибка."
-                                               End Sub))
+                                                    tcCheckUpdate.SelectedIndex = 0
+                                                    lblProgress.Text = "Неизвестная ошибка."
+                                                End Sub))
                 End If
             Catch ex As Exception
                 Me.Invoke(New MethodInvoker(Sub()
-                                               tcCheckUpdate.SelectedIndex = 0
-                                               lblProgress.Text = "Информация об обновлениях временно недоступна."
-                                           End Sub))
+                                                tcCheckUpdate.SelectedIndex = 0
+                                                lblProgress.Text = "Информация об обновлениях временно недоступна."
+                                            End Sub))
             End Try
         Catch ex As Exception
             Me.Invoke(New MethodInvoker(Sub()
-                                           tcCheckUpdate.SelectedIndex = 0
-                                           lblProgress.Text = "Нет соединения с сервером обновлений."
-                                       End Sub))
+                                            tcCheckUpdate.SelectedIndex = 0
+                                            lblProgress.Text = "Нет соединения с сервером обновлений."
+                                        End Sub))
         End Try
     End Sub
 
